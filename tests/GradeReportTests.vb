@@ -1,0 +1,18 @@
+Public Class GradeReportTests
+
+    <Theory>
+    <InlineData("90", "A")>
+    <InlineData("80", "B")>
+    <InlineData("70", "C")>
+    <InlineData("60", "D")>
+    <InlineData("59", "F")>
+    Sub ConvertGivesLetterFromItsLowerBound(ByVal score As String, ByVal letter As String)
+        Using form As New gradeReport.Form1
+            form.Show()
+            Ctl(form, "txtScore").Text = score
+            Ctl(form, "btnConvert").PerformClick()
+            Assert.Equal(letter, Ctl(form, "lblLetter").Text)
+        End Using
+    End Sub
+
+End Class
