@@ -7,11 +7,11 @@ Public Class AmountWorthTests
         CultureInfo.CurrentCulture = CultureInfo.GetCultureInfo("en-US")
         Using form As New AmountWorth.Form1
             Assert.True(ShowsMessageBox(Sub() form.Show()))
-            Ctl(form, "txtAmount").Text = "1000"
-            Ctl(form, "txtRate").Text = "5"
-            Ctl(form, "nudYears").Value = 2
-            Ctl(form, "btnCalculate").PerformClick()
-            Dim list As ListBox = Ctl(form, "lstOutput")
+            FindControl(form, "txtAmount").Text = "1000"
+            FindControl(form, "txtRate").Text = "5"
+            FindControl(form, "nudYears").Value = 2
+            FindControl(form, "btnCalculate").PerformClick()
+            Dim list As ListBox = FindControl(form, "lstOutput")
             Assert.Equal({"Years      Amount Worth",
                           "========================",
                           "Year 1: $1,050.00",

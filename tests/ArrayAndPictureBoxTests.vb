@@ -9,13 +9,13 @@ Public Class ArrayAndPictureBoxTests
         Using form As New ArrayAndPictureBox.Form1
             form.Show()
             For click As Integer = 1 To nextClicks
-                Ctl(form, "btnNext").PerformClick()
+                FindControl(form, "btnNext").PerformClick()
             Next
             For click As Integer = 1 To previousClicks
-                Ctl(form, "btnPrevious").PerformClick()
+                FindControl(form, "btnPrevious").PerformClick()
             Next
             ' Each placeholder image is one flat colour of its own.
-            Dim shown As Bitmap = Ctl(form, "picSamples").Image
+            Dim shown As Bitmap = FindControl(form, "picSamples").Image
             Using image As New Bitmap(expected)
                 Assert.Equal(image.GetPixel(10, 10), shown.GetPixel(10, 10))
             End Using

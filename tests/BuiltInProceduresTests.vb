@@ -7,12 +7,12 @@ Public Class BuiltInProceduresTests
         CultureInfo.CurrentCulture = CultureInfo.GetCultureInfo("en-US")
         Using form As New BuiltInProcedures.Form1
             form.Show()
-            Ctl(form, "txtString").Text = "ExAmPle"
-            Ctl(form, "txtNumber1").Text = "6.25"
-            Ctl(form, "txtNumber2").Text = "2"
-            Assert.False(ShowsMessageBox(Sub() Ctl(form, "btnSubmit").PerformClick()))
+            FindControl(form, "txtString").Text = "ExAmPle"
+            FindControl(form, "txtNumber1").Text = "6.25"
+            FindControl(form, "txtNumber2").Text = "2"
+            Assert.False(ShowsMessageBox(Sub() FindControl(form, "btnSubmit").PerformClick()))
 
-            Dim list As ListBox = Ctl(form, "lstOutput")
+            Dim list As ListBox = FindControl(form, "lstOutput")
             Dim lines As List(Of String) = list.Items.Cast(Of String)().ToList()
             Assert.Equal({"Your word has 7 characters.",
                           "Your word shown in upper case: EXAMPLE",
@@ -36,10 +36,10 @@ Public Class BuiltInProceduresTests
     Sub WordOfSixCharactersShowsMessageAndLeavesList()
         Using form As New BuiltInProcedures.Form1
             form.Show()
-            Dim list As ListBox = Ctl(form, "lstOutput")
+            Dim list As ListBox = FindControl(form, "lstOutput")
             list.Items.Add("earlier")
-            Ctl(form, "txtString").Text = "sixsix"
-            Assert.True(ShowsMessageBox(Sub() Ctl(form, "btnSubmit").PerformClick()))
+            FindControl(form, "txtString").Text = "sixsix"
+            Assert.True(ShowsMessageBox(Sub() FindControl(form, "btnSubmit").PerformClick()))
             Assert.Equal({"earlier"}, list.Items.Cast(Of String)())
         End Using
     End Sub

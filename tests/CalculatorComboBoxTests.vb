@@ -9,11 +9,11 @@ Public Class CalculatorComboBoxTests
     Sub SubmitAppliesPickedOperation(ByVal operation As Integer, ByVal second As String, ByVal expected As String, ByVal message As Boolean)
         Using form As New CalculatorComboBox.Form1
             form.Show()
-            Ctl(form, "txtInputOne").Text = "8"
-            Ctl(form, "txtInputTwo").Text = second
-            Ctl(form, "cmbOperation").SelectedIndex = operation
-            Assert.Equal(message, ShowsMessageBox(Sub() Ctl(form, "btnCalculate").PerformClick()))
-            Assert.Equal(expected, Ctl(form, "lblResult").Text)
+            FindControl(form, "txtInputOne").Text = "8"
+            FindControl(form, "txtInputTwo").Text = second
+            FindControl(form, "cmbOperation").SelectedIndex = operation
+            Assert.Equal(message, ShowsMessageBox(Sub() FindControl(form, "btnCalculate").PerformClick()))
+            Assert.Equal(expected, FindControl(form, "lblResult").Text)
         End Using
     End Sub
 

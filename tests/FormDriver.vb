@@ -3,7 +3,7 @@ Module FormDriver
     ''' <summary>
     ''' Finds a control of the form by its designer name, at any depth.
     ''' </summary>
-    Function Ctl(ByVal form As Form, ByVal name As String) As Object
+    Function FindControl(ByVal form As Form, ByVal name As String) As Object
         Return form.Controls.Find(name, True)(0)
     End Function
 

@@ -9,9 +9,9 @@ Public Class GradeReportTests
     Sub ConvertGivesLetterFromItsLowerBound(ByVal score As String, ByVal letter As String)
         Using form As New gradeReport.Form1
             form.Show()
-            Ctl(form, "txtScore").Text = score
-            Ctl(form, "btnConvert").PerformClick()
-            Assert.Equal(letter, Ctl(form, "lblLetter").Text)
+            FindControl(form, "txtScore").Text = score
+            FindControl(form, "btnConvert").PerformClick()
+            Assert.Equal(letter, FindControl(form, "lblLetter").Text)
         End Using
     End Sub
 

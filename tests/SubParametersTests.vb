@@ -4,11 +4,11 @@ Public Class SubParametersTests
     Sub CalculateShowsSumAndProduct()
         Using form As New SubParameters.Form1
             form.Show()
-            Ctl(form, "nudFirst").Value = 3
-            Ctl(form, "nudSecond").Value = 4
-            Ctl(form, "btnCalculate").PerformClick()
-            Assert.Equal("7", Ctl(form, "txtAddResult").Text)
-            Assert.Equal("12", Ctl(form, "txtMulResult").Text)
+            FindControl(form, "nudFirst").Value = 3
+            FindControl(form, "nudSecond").Value = 4
+            FindControl(form, "btnCalculate").PerformClick()
+            Assert.Equal("7", FindControl(form, "txtAddResult").Text)
+            Assert.Equal("12", FindControl(form, "txtMulResult").Text)
         End Using
     End Sub
 

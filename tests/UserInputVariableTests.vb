@@ -4,11 +4,11 @@ Public Class UserInputVariableTests
     Sub RepeatEchoesNameAndInteger()
         Using form As New UserInputVariable.Form1
             form.Show()
-            Ctl(form, "txtName").Text = "Ada"
-            Ctl(form, "txtNumber").Text = "42"
-            Ctl(form, "btnRepeat").PerformClick()
-            Assert.Equal("Hello, Ada!", Ctl(form, "lblOutName").Text)
-            Assert.Equal("The integer you entered is: 42", Ctl(form, "lblNumber").Text)
+            FindControl(form, "txtName").Text = "Ada"
+            FindControl(form, "txtNumber").Text = "42"
+            FindControl(form, "btnRepeat").PerformClick()
+            Assert.Equal("Hello, Ada!", FindControl(form, "lblOutName").Text)
+            Assert.Equal("The integer you entered is: 42", FindControl(form, "lblNumber").Text)
         End Using
     End Sub
 
