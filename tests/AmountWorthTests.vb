@@ -19,4 +19,17 @@ Public Class AmountWorthTests
         End Using
     End Sub
 
+    <Theory>
+    <InlineData("", "5")>
+    <InlineData("1000", "five")>
+    Sub CalculateReportsNonNumericAmountOrRate(ByVal amount As String, ByVal rate As String)
+        Using form As New AmountWorth.Form1
+            ShowsMessageBox(Sub() form.Show())
+            FindControl(form, "txtAmount").Text = amount
+            FindControl(form, "txtRate").Text = rate
+            Assert.True(ShowsMessageBox(Sub() FindControl(form, "btnCalculate").PerformClick()))
+            Assert.Empty(FindControl(form, "lstOutput").Items)
+        End Using
+    End Sub
+
 End Class

@@ -1,10 +1,15 @@
 Public Class Form1
 
     ''' <summary>
-    ''' CInt throws on empty or non-numeric text and rounds halves to even, so "89.5" becomes 90, an
+    ''' Empty or non-numeric text is reported; CInt rounds halves to even, so "89.5" becomes 90, an
     ''' A.
     ''' </summary>
     Private Sub btnConvert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConvert.Click
+
+        If Not IsNumeric(txtScore.Text) Then
+            MessageBox.Show("You must enter a numeric score.")
+            Exit Sub
+        End If
 
         ' save variable
         Dim intScore As Integer = CInt(txtScore.Text)

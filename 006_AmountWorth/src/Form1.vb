@@ -8,6 +8,11 @@ Public Class Form1
 
         lstOutput.Items.Clear()
 
+        If Not IsNumeric(txtAmount.Text) OrElse Not IsNumeric(txtRate.Text) Then
+            MessageBox.Show("You must enter a numeric amount and rate.")
+            Exit Sub
+        End If
+
         dblAmount = txtAmount.Text
         ' The rate is typed as a percent, so 5 becomes 0.05.
         dblInterestRate = txtRate.Text / 100

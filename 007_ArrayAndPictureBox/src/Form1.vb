@@ -33,6 +33,9 @@ Public Class Form1
     ''' Image.FromFile throw.
     ''' </summary>
     Private Sub DisplayImage()
+        Dim imgPrevious As Image = picSamples.Image
         picSamples.Image = Image.FromFile(strImageNames(intCurrentImage))
+        ' The replaced image is released so it holds no memory or file lock.
+        If imgPrevious IsNot Nothing Then imgPrevious.Dispose()
     End Sub
 End Class
