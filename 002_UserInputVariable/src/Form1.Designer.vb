@@ -25,7 +25,7 @@ Partial Class Form1
         Me.txtName = New System.Windows.Forms.TextBox()
         Me.lblName = New System.Windows.Forms.Label()
         Me.btnRepeat = New System.Windows.Forms.Button()
-        Me.lblPassword = New System.Windows.Forms.Label()
+        Me.lblInteger = New System.Windows.Forms.Label()
         Me.txtNumber = New System.Windows.Forms.TextBox()
         Me.lblInput = New System.Windows.Forms.Label()
         Me.lblOutput = New System.Windows.Forms.Label()
@@ -61,15 +61,15 @@ Partial Class Form1
         Me.btnRepeat.Text = "Repeat"
         Me.btnRepeat.UseVisualStyleBackColor = True
         '
-        'lblPassword
+        'lblInteger
         '
-        Me.lblPassword.AutoSize = True
-        Me.lblPassword.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPassword.Location = New System.Drawing.Point(27, 66)
-        Me.lblPassword.Name = "lblPassword"
-        Me.lblPassword.Size = New System.Drawing.Size(177, 20)
-        Me.lblPassword.TabIndex = 4
-        Me.lblPassword.Text = "Please enter an integer:"
+        Me.lblInteger.AutoSize = True
+        Me.lblInteger.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblInteger.Location = New System.Drawing.Point(27, 66)
+        Me.lblInteger.Name = "lblInteger"
+        Me.lblInteger.Size = New System.Drawing.Size(177, 20)
+        Me.lblInteger.TabIndex = 4
+        Me.lblInteger.Text = "Please enter an integer:"
         '
         'txtNumber
         '
@@ -129,7 +129,7 @@ Partial Class Form1
         Me.Controls.Add(Me.lblOutput)
         Me.Controls.Add(Me.lblInput)
         Me.Controls.Add(Me.txtNumber)
-        Me.Controls.Add(Me.lblPassword)
+        Me.Controls.Add(Me.lblInteger)
         Me.Controls.Add(Me.btnRepeat)
         Me.Controls.Add(Me.lblName)
         Me.Controls.Add(Me.txtName)
@@ -142,7 +142,7 @@ Partial Class Form1
     Friend WithEvents txtName As System.Windows.Forms.TextBox
     Friend WithEvents lblName As System.Windows.Forms.Label
     Friend WithEvents btnRepeat As System.Windows.Forms.Button
-    Friend WithEvents lblPassword As System.Windows.Forms.Label
+    Friend WithEvents lblInteger As System.Windows.Forms.Label
     Friend WithEvents txtNumber As System.Windows.Forms.TextBox
     Friend WithEvents lblInput As System.Windows.Forms.Label
     Friend WithEvents lblOutput As System.Windows.Forms.Label
