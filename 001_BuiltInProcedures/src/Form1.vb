@@ -2,8 +2,8 @@ Public Class Form1
 
     Private Sub btnSubmit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSubmit.Click
 
-        Dim introNumber1 As Double
-        Dim introNumber2 As Double
+        Dim dblNumber1 As Double
+        Dim dblNumber2 As Double
         Dim intStringLength As Integer
 
         intStringLength = Len(txtString.Text)
@@ -22,16 +22,16 @@ Public Class Form1
 
             ' Val reads only the leading numeric part and yields 0 for empty or non-numeric text;
             ' "12abc" gives 12.
-            introNumber1 = Val(txtNumber1.Text)
-            introNumber2 = Val(txtNumber2.Text)
+            dblNumber1 = Val(txtNumber1.Text)
+            dblNumber2 = Val(txtNumber2.Text)
 
             ' A negative first number gives NaN.
-            lstOutput.Items.Add("The square root of your first number is: " & Math.Sqrt(introNumber1))
-            lstOutput.Items.Add("The first number to the power of the second number is: " & Math.Pow(introNumber1, introNumber2))
-            lstOutput.Items.Add("The larger number is: " & Math.Max(introNumber1, introNumber2))
-            lstOutput.Items.Add("The smaller number is: " & Math.Min(introNumber1, introNumber2))
+            lstOutput.Items.Add("The square root of your first number is: " & Math.Sqrt(dblNumber1))
+            lstOutput.Items.Add("The first number to the power of the second number is: " & Math.Pow(dblNumber1, dblNumber2))
+            lstOutput.Items.Add("The larger number is: " & Math.Max(dblNumber1, dblNumber2))
+            lstOutput.Items.Add("The smaller number is: " & Math.Min(dblNumber1, dblNumber2))
             ' Math.Round sends halves to the nearest even number, so 2.5 gives 2 and 3.5 gives 4.
-            lstOutput.Items.Add("Round up the first number: " & Math.Round(introNumber1))
+            lstOutput.Items.Add("Round up the first number: " & Math.Round(dblNumber1))
 
             Dim randomGenerator As New Random
             Dim intRandom As Integer
